@@ -1,0 +1,3 @@
+Public Class info
+
+End Class
