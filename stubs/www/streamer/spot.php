@@ -1,0 +1,1 @@
+Luister ook naar Radio Tulp#http://www.stationlist.example/tulp?bron=spot
