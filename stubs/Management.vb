@@ -1,6 +1,5 @@
 ' Stand-in for the WMI classes of System.Management, which Mono does not implement. It answers
 ' queries on Win32_ComputerSystem and Win32_OperatingSystem from this machine's own files.
-Imports System.Collections.Generic
 Imports System.IO
 
 Namespace Global.System.Management
