@@ -17,6 +17,10 @@ Public Class streamer
     Private Declare Function SetProcessWorkingSetSize Lib "kernel32.dll" (ByVal process As IntPtr, ByVal minimumWorkingSetSize As Integer, ByVal maximumWorkingSetSize As Integer) As Integer
 
     Private Sub VALDEBEXPlayer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono raises Load again each time the window is made anew, as ShowInTaskbar does; run it once.
+        Static loaded As Boolean
+        If loaded Then Exit Sub
+        loaded = True
         ' The bar starts at the player's stored volume.
         Me.barVolume.Value = player.settings.volume
 

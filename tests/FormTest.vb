@@ -31,6 +31,13 @@ Public MustInherit Class FormTest
         target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {Nothing, EventArgs.Empty})
     End Sub
 
+    ''' <summary>Every station in the form's genre lists, by name.</summary>
+    Protected Shared Function Listed(ByVal form As Streamer.streamer) As String()
+        Return (From tabs In {form.tabsRadio, form.tabsTV}, page In tabs.TabPages.Cast(Of TabPage)(),
+                list In page.Controls.OfType(Of ListBox)(), station In list.Items.Cast(Of String)()
+                Select station Order By station).ToArray()
+    End Function
+
     Protected Shared Function LastEntry(ByVal log As String) As String
         Return File.ReadAllLines(log).Last(Function(line) line <> "")
     End Function

@@ -14,11 +14,8 @@ Public Class StreamerTests
         Assert.Equal({"Kanaal Een"}, form.lstTValgemeen.Items.Cast(Of String)())
         Assert.Equal({"Kinder TV"}, form.lstTVkids.Items.Cast(Of String)())
         ' The stations under a genre that the code does not list are in none.
-        Dim listed = From tabs In {form.tabsRadio, form.tabsTV}, page In tabs.TabPages.Cast(Of TabPage)(),
-                     list In page.Controls.OfType(Of ListBox)(), station In list.Items.Cast(Of String)()
-                     Select station Order By station
         Assert.Equal({"Hitzender 101", "Jazz Cafe", "Kanaal Een", "Kinder TV", "Nieuws 24", "Radio Tulp",
-                      "Radio Zonnestraal", "Trance FM"}, listed)
+                      "Radio Zonnestraal", "Trance FM"}, Listed(form))
         Assert.Equal("AUDIOLOG #", File.ReadAllLines("log_audio.txt")(0))
         Assert.Equal("VIDEOLOG #", File.ReadAllLines("log_video.txt")(0))
     End Sub
@@ -204,6 +201,9 @@ Public Class StreamerTests
     <Fact>
     Public Sub ClosingTheWindowSendsItToTheTrayAndTheIconRestoresIt()
         Dim form As Streamer.streamer = ShowStreamer()
+        form.lstRadioPop.SelectedIndex = form.lstRadioPop.Items.IndexOf("Hitzender 101")
+        Dim pick As String = LastEntry("log_audio.txt")
+        Dim stations As String() = Listed(form)
         form.Close()
         ' Mono reads the window state back from the X window, which ShowInTaskbar has just made
         ' anew, so whether the window minimized is not asked here.
@@ -216,6 +216,14 @@ Public Class StreamerTests
         Assert.Equal(FormWindowState.Normal, form.WindowState)
         Assert.False(form.notifyicon.Visible)
         Assert.True(form.ShowInTaskbar)
+
+        ' The window comes back as it was: the pick is still logged and the lists are unchanged.
+        Assert.Equal(pick, LastEntry("log_audio.txt"))
+        Assert.Equal(stations, Listed(form))
+        form.lstRadioDance.SelectedIndex = 0
+        Assert.Equal("http://www.stationlist.example/streams/trancefm.mp3", form.player.URL)
+        Assert.EndsWith(" # Trance FM", LastEntry("log_audio.txt"))
+        Assert.Contains(pick, File.ReadAllLines("log_audio.txt"))
     End Sub
 
     <Fact>
