@@ -18,9 +18,9 @@ Public MustInherit Class FormTest
         Directory.SetCurrentDirectory(scratch)
     End Sub
 
-    ''' <summary>A new main form, shown so that its load runs.</summary>
-    Protected Function ShowStreamer() As Streamer.streamer
-        Dim form As New Streamer.streamer
+    ''' <summary>The main form, new unless given, shown so that its load runs.</summary>
+    Protected Function ShowStreamer(Optional ByVal form As Streamer.streamer = Nothing) As Streamer.streamer
+        If form Is Nothing Then form = New Streamer.streamer
         shown.Add(form)
         form.Show()
         Return form

@@ -167,8 +167,9 @@ Public Class StreamerTests
     End Sub
 
     <Fact>
-    Public Sub CloseButtonUploadsBothLogsAndDeletesThem()
-        Dim form As Streamer.streamer = ShowStreamer()
+    Public Sub CloseButtonUploadsBothLogsAndDeletesThemAndTheEndHidesTheTrayIcon()
+        ' The main window as the program makes it, which the application's Shutdown reaches.
+        Dim form As Streamer.streamer = ShowStreamer(Streamer.My.MyProject.Forms.streamer)
         form.lstRadioPop.SelectedIndex = 0
         form.lstTVkids.SelectedIndex = 0
         Dim audio As String = File.ReadAllText("log_audio.txt")
@@ -182,6 +183,10 @@ Public Class StreamerTests
         Dim uploaded As String() = Directory.GetFiles(stats)
         Assert.Equal(audio, File.ReadAllText(uploaded.Single(Function(f) f.EndsWith(" audio_log.txt"))))
         Assert.Equal(video, File.ReadAllText(uploaded.Single(Function(f) f.EndsWith(" video_log.txt"))))
+
+        ' The program's end raises Shutdown, as My.Application's run does once its forms are gone.
+        GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Streamer.My.MyProject.Application, Nothing)
+        Assert.False(form.notifyicon.Visible)
     End Sub
 
     <Fact>
