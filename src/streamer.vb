@@ -190,7 +190,7 @@ Public Class streamer
                 sw.Close()
 
                 'Upload systeminfo to stats folder
-                Dim ftp As New FTPclient("ftp.stationlist.example", "FTP_USER", "FTP_PASSWORD")
+                Dim ftp As New FTPclient("ftp.stationlist.example", ConfigurationManager.AppSettings("FtpUser"), ConfigurationManager.AppSettings("FtpPassword"))
                 Dim filePath As String = ""
                 ' The remote name uses the current culture's date format, so it differs per
                 ' machine locale.
@@ -456,7 +456,7 @@ Public Class streamer
 
         Try
 
-            Dim ftp As New FTPclient("ftp.stationlist.example", "FTP_USER", "FTP_PASSWORD")
+            Dim ftp As New FTPclient("ftp.stationlist.example", ConfigurationManager.AppSettings("FtpUser"), ConfigurationManager.AppSettings("FtpPassword"))
 
             Dim logName As String = ""
             'upload audio log
