@@ -534,6 +534,8 @@ Public Class streamer
     ''' is what ends the application.
     ''' </summary>
     Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        ' The close button's Application.Exit closes the window with this reason; it is let through.
+        If TypeOf e Is FormClosingEventArgs AndAlso CType(e, FormClosingEventArgs).CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
         e.Cancel = True
         notifyicon.Visible = True
         ' The string is converted to an Integer timeout of 1000 ms.

@@ -175,6 +175,10 @@ Public Class StreamerTests
         Dim audio As String = File.ReadAllText("log_audio.txt")
         Dim video As String = File.ReadAllText("log_video.txt")
         Dim stats As String = ClearFtp("stats")
+        ' On .NET the button's Application.Exit raises Closing with its reason; the window lets it through.
+        Dim exitCall As New FormClosingEventArgs(CloseReason.ApplicationExitCall, False)
+        GetType(Form).GetMethod("OnClosing", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, New Object() {exitCall})
+        Assert.False(exitCall.Cancel)
 
         form.btnClose.PerformClick()
 
