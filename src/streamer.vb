@@ -192,9 +192,9 @@ Public Class streamer
                 'Upload systeminfo to stats folder
                 Dim ftp As New FTPclient("ftp.stationlist.example", ConfigurationManager.AppSettings("FtpUser"), ConfigurationManager.AppSettings("FtpPassword"))
                 Dim filePath As String = ""
-                ' The remote name uses the current culture's date format, so it differs per
-                ' machine locale.
-                filePath = Date.Now & " systeminfo.txt"
+                ' The remote name has a fixed date format without slashes or colons, whatever the
+                ' machine's locale.
+                filePath = Date.Now.ToString("dd-MM-yyyy HH.mm.ss", Globalization.CultureInfo.InvariantCulture) & " systeminfo.txt"
                 ftp.Upload("systeminfo.txt", "httpdocs/systeminfo/" & filePath)
 
             End If
@@ -460,11 +460,11 @@ Public Class streamer
 
             Dim logName As String = ""
             'upload audio log
-            logName = Date.Now & " audio_log.txt"
+            logName = Date.Now.ToString("dd-MM-yyyy HH.mm.ss", Globalization.CultureInfo.InvariantCulture) & " audio_log.txt"
             ftp.Upload("log_audio.txt", "httpdocs/stats/" & logName)
 
             'upload video log
-            logName = Date.Now & " video_log.txt"
+            logName = Date.Now.ToString("dd-MM-yyyy HH.mm.ss", Globalization.CultureInfo.InvariantCulture) & " video_log.txt"
             ftp.Upload("log_video.txt", "httpdocs/stats/" & logName)
 
             'remove files

@@ -42,6 +42,17 @@ Public MustInherit Class FormTest
         Return File.ReadAllLines(log).Last(Function(line) line <> "")
     End Function
 
+    ''' <summary>Runs a step under another locale, as on a machine set to it.</summary>
+    Protected Shared Sub WithCulture(ByVal name As String, ByVal action As Action)
+        Dim culture As CultureInfo = CultureInfo.CurrentCulture
+        CultureInfo.CurrentCulture = New CultureInfo(name)
+        Try
+            action()
+        Finally
+            CultureInfo.CurrentCulture = culture
+        End Try
+    End Sub
+
     ''' <summary>Empties a folder of the FTP server, so that what a test uploads stands alone.</summary>
     Protected Shared Function ClearFtp(ByVal folder As String) As String
         Dim dir As String = Path.Combine(FtpRoot, folder)

@@ -23,7 +23,8 @@ Public Class StreamerTests
     <Fact>
     Public Sub FirstLoadInAFolderWritesAndUploadsSystemInfoOnce()
         Dim uploads As String = ClearFtp("systeminfo")
-        ShowStreamer()
+        ' A locale whose dates have slashes and colons, which a remote name cannot carry.
+        WithCulture("en-US", Sub() ShowStreamer())
 
         Dim lines As String() = File.ReadAllLines("systeminfo.txt")
         Assert.Equal({"STREAMERVERSION", "COMPUTER", "MODEL", "OSNAME", "OSVERSION", "SYSTEMTYEP", "MEMORY"},
@@ -32,7 +33,7 @@ Public Class StreamerTests
         Assert.True(CULng(lines(19)) > 0UL)
         Dim uploaded As String = Directory.GetFiles(uploads).Single()
         Assert.Equal(File.ReadAllText("systeminfo.txt"), File.ReadAllText(uploaded))
-        Dim stamp As Date = Date.Parse(Path.GetFileName(uploaded).Replace(" systeminfo.txt", ""))
+        Dim stamp As Date = Date.ParseExact(Path.GetFileName(uploaded).Replace(" systeminfo.txt", ""), "dd-MM-yyyy HH.mm.ss", Nothing)
         Assert.InRange(stamp, Date.Now.AddMinutes(-1), Date.Now)
 
         ' A folder that has the file already uploads nothing.
@@ -180,7 +181,7 @@ Public Class StreamerTests
         GetType(Form).GetMethod("OnClosing", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, New Object() {exitCall})
         Assert.False(exitCall.Cancel)
 
-        form.btnClose.PerformClick()
+        WithCulture("en-US", Sub() form.btnClose.PerformClick())
 
         Assert.False(File.Exists("log_audio.txt"))
         Assert.False(File.Exists("log_video.txt"))
