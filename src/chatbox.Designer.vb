@@ -43,6 +43,7 @@ Partial Class chatbox
         '
         'Timer1
         '
+        Me.Timer1.Enabled = True
         Me.Timer1.Interval = 5000
         '
         'chatbox
