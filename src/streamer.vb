@@ -102,6 +102,7 @@ Public Class streamer
                     End If
                 End If
             End While
+            reader.Close()
 
             'Create readers
             reader2 = New XmlTextReader("video_list.xml")
@@ -151,6 +152,7 @@ Public Class streamer
                     End If
                 End If
             End While
+            reader2.Close()
 
             'system info
             Dim filePath_info As String = "systeminfo.txt"
@@ -204,15 +206,19 @@ Public Class streamer
 
         End Try
 
-        'Create audiolog
-        Dim swAudio As StreamWriter = File.CreateText("log_audio.txt")
-        swAudio.WriteLine("AUDIOLOG #")
-        swAudio.Close()
+        'Create audiolog, unless one that was not uploaded is still there
+        If Not File.Exists("log_audio.txt") Then
+            Dim swAudio As StreamWriter = File.CreateText("log_audio.txt")
+            swAudio.WriteLine("AUDIOLOG #")
+            swAudio.Close()
+        End If
 
         'Create videolog
-        Dim swVideo As StreamWriter = File.CreateText("log_video.txt")
-        swVideo.WriteLine("VIDEOLOG #")
-        swVideo.Close()
+        If Not File.Exists("log_video.txt") Then
+            Dim swVideo As StreamWriter = File.CreateText("log_video.txt")
+            swVideo.WriteLine("VIDEOLOG #")
+            swVideo.Close()
+        End If
 
     End Sub
 
@@ -234,7 +240,7 @@ Public Class streamer
         Dim sw2 As StreamWriter = New StreamWriter("log_audio.txt")
 
         'Write intial audio log
-        sw2.WriteLine(listening)
+        sw2.Write(listening)
         ' Entry format: "<current date and time> # <station name>".
         sw2.WriteLine(Date.Now & " # " & strLogging)
         sw2.Close()
@@ -255,7 +261,7 @@ Public Class streamer
         Dim sw2 As StreamWriter = New StreamWriter("log_video.txt")
 
         'Write video log
-        sw2.WriteLine(listening)
+        sw2.Write(listening)
         sw2.WriteLine(Date.Now & " # " & strLogging)
         sw2.Close()
 
@@ -307,6 +313,7 @@ Public Class streamer
                 End If
             End If
         End While
+        reader.Close()
 
         ' This is logged even when no station in the catalogue matched and nothing started
         ' playing.
@@ -353,6 +360,7 @@ Public Class streamer
                 End If
             End If
         End While
+        reader.Close()
 
         logVideo(stationName)
 
@@ -509,6 +517,10 @@ Public Class streamer
             Dim spotinfo As String()
 
             spot = sr.ReadToEnd
+
+            'close reader
+            sr.Close()
+
             ' Expected text is "message#link", e.g. "Promo#target" gives ("Promo", "target").
             ' Extra fields are ignored. Without a '#' the index 1 access throws, after the message
             ' has already been shown.
@@ -518,9 +530,6 @@ Public Class streamer
             ' writes last is shown.
             Me.lblPlaynow.Text = spotinfo(0)
             Me.lblPlaynowLink.Text = spotinfo(1)
-
-            'close reader
-            sr.Close()
 
         Catch exc As Exception
 
