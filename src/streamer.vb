@@ -206,7 +206,7 @@ Public Class streamer
 
         End Try
 
-        'Create audiolog, unless one that was not uploaded is still there
+        'Create audiolog
         If Not File.Exists("log_audio.txt") Then
             Dim swAudio As StreamWriter = File.CreateText("log_audio.txt")
             swAudio.WriteLine("AUDIOLOG #")
