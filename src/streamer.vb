@@ -447,7 +447,7 @@ Public Class streamer
         player.Ctlcontrols.stop()
     End Sub
 
-    Private Sub btnFullscreen_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFullscreen.Click
+    Private Sub btnFullscreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFullscreen.Click
         ' Fullscreen is requested only while a stream is playing; otherwise the click does
         ' nothing.
         If player.playState = WMPLib.WMPPlayState.wmppsPlaying Then
@@ -459,7 +459,7 @@ Public Class streamer
     ''' Both logs go up under timestamped names; local copies are deleted only after both uploads
     ''' succeed. Any failure skips the rest, and the application exits either way.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         'Save logs
 
         Try
@@ -542,7 +542,7 @@ Public Class streamer
     ''' Closing the window is cancelled and the form is sent to the tray instead; the close button
     ''' is what ends the application.
     ''' </summary>
-    Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub streamer_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         ' The close button's Application.Exit closes the window with this reason; it is let through.
         If TypeOf e Is FormClosingEventArgs AndAlso CType(e, FormClosingEventArgs).CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
         e.Cancel = True
