@@ -29,7 +29,6 @@ Public Class streamer
         Dim reader As XmlTextReader
         Dim reader2 As XmlTextReader
         Dim station As String = ""
-        Dim logging As String = ""
         Dim genre As String = ""
 
         Me.player.stretchToFit = True
@@ -547,8 +546,7 @@ Public Class streamer
         If TypeOf e Is FormClosingEventArgs AndAlso CType(e, FormClosingEventArgs).CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
         e.Cancel = True
         notifyicon.Visible = True
-        ' The string is converted to an Integer timeout of 1000 ms.
-        notifyicon.ShowBalloonTip("1000")
+        notifyicon.ShowBalloonTip(1000)
         Me.WindowState = FormWindowState.Minimized
         Me.ShowInTaskbar = False
     End Sub
